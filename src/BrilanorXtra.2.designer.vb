@@ -1,0 +1,4 @@
+Partial Public Class BrilanorXtra
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
