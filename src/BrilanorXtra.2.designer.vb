@@ -1,4 +1,0 @@
-Partial Public Class BrilanorXtra
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class BrilanorXtra
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
