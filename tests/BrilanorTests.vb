@@ -23,6 +23,7 @@ Public Class BrilanorTests
     Private Shared ReadOnly ReadingCells As String() = Numbered("XrTbl5RRColVal", 4).Concat(Numbered("XrTbl5LRColVal", 4)).ToArray()
     Private Shared ReadOnly LensCells As String() = {"XrTbl6RightEyeColName"}.Concat(Numbered("XrTbl6RVal", 9)).Concat({"XrTbl6LeftEyeColName"}).Concat(Numbered("XrTbl6LVal", 9)).ToArray()
     Private Shared ReadOnly CaptionCells As String() = Numbered("XrTbl5RColName", 4).Concat(Numbered("XrTbl5LColName", 4)).ToArray()
+    Private Shared ReadOnly SectionCells As String() = DistanceCells.Concat(ReadingCells).Concat(LensCells).ToArray()
 
     <Fact>
     Public Sub PrintsEveryPartOfAnOrder()
@@ -72,7 +73,7 @@ Public Class BrilanorTests
 
         Dim headerOnly = Print(New Brilanor, Store, 126)
         Assert.Equal("CustomerName", headerOnly("XrTbl4CusFirstName"))
-        ExpectUnset(headerOnly, DistanceCells.Concat(ReadingCells).Concat(LensCells))
+        ExpectUnset(headerOnly, SectionCells)
     End Sub
 
     <Fact>
@@ -86,7 +87,7 @@ Public Class BrilanorTests
         Dim second = Print(plugIn, Store, 126)
 
         Assert.Equal("A126", second("XrTbl3OrderNo"))
-        ExpectUnset(second, DistanceCells.Concat(ReadingCells).Concat(LensCells))
+        ExpectUnset(second, SectionCells)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
