@@ -40,9 +40,10 @@ Public Class Brilanor
             ' stage reached. For example, a missing Address1 column fails with "ErrChk : 2".
             ErrChk = "1"
             Dim XR1 As New BrilanorXtra
-            ' These fields outlive a call, so the slots are cleared first. Otherwise XML from an
-            ' earlier print could fill this one. An empty slot has no "<DocumentElement>", so its
-            ' section is skipped.
+            ' These fields outlive a call, so the slots and the store details are cleared first.
+            ' Otherwise XML from an earlier print could fill this one or its error message. An empty
+            ' slot has no "<DocumentElement>", so its section is skipped.
+            StoreDetails = ""
             xmlString(0) = ""
             xmlString(1) = ""
             xmlString(2) = ""

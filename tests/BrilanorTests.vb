@@ -47,8 +47,13 @@ Public Class BrilanorTests
 
     <Fact>
     Public Sub StoreCodeZeroStopsThePrint()
-        Dim ex = Assert.Throws(Of ApplicationException)(Sub() Print(New Brilanor, 0, 125))
-        Assert.EndsWith("ErrChk : 2", ex.Message)
+        AddStore()
+        AddOrder(125, True, False, False, False)
+        Dim plugIn As New Brilanor
+        Print(plugIn, Store, 125)
+
+        Dim ex = Assert.Throws(Of ApplicationException)(Sub() Print(plugIn, 0, 125))
+        Assert.Equal(" - ssp_GetStoreDetails4PrintOut ErrChk : 2", ex.Message)
     End Sub
 
     <Fact>
